@@ -1,0 +1,10 @@
+Namespace Enums
+
+    Public Enum ConnectionError
+        WinSockHostNotFound
+        WinSockConnectionTimedOut
+        WinSockSocketAccessForbidden
+        Other
+    End Enum
+
+End Namespace
