@@ -13,4 +13,7 @@ if [ ! -f sqlserver.example.pfx ]; then
     -subj /CN=sqlserver.example -addext subjectAltName=DNS:sqlserver.example 2>/dev/null
   openssl pkcs12 -export -legacy -in sqlserver.example.crt -inkey sqlserver.example.key -out sqlserver.example.pfx -passout pass:
 fi
+# Mono's store keeps one file for each subject, and cert-sync would drop the new certificate along
+# with an older one for the same name: that one goes first.
+rm -f ~/.config/.mono/new-certs/Trust/"$(openssl x509 -hash -noout -in sqlserver.example.crt)".0
 cert-sync --quiet --user sqlserver.example.crt
