@@ -14,6 +14,17 @@ Public Class ResultEmailerTests
     End Sub
 
     <Fact>
+    Public Sub MailForAFailureGivesTheErrorAndTheMessage()
+        Dim failure As New ConnectionTestResult(False, "Hill Primary", "Northshire", Enums.ConnectionError.Other, New Exception("No route"))
+        Using server = SimpleSmtpServer.Start(25)
+            Assert.True(ResultEmailer.TryEmailResult(failure))
+            Dim body As String = server.ReceivedEmail(0).MessageParts(0).BodyData
+            Assert.Contains("Other", body)
+            Assert.Contains("No route", body)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ReturnsFalseWithNoSmtpServer()
         Assert.False(ResultEmailer.TryEmailResult(_result))
     End Sub
