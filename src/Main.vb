@@ -34,7 +34,10 @@ Public Class Main
   ''' </summary>
   Private Sub _bgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles _testingBackgroundWorker.DoWork
     Dim bgWorker As BackgroundWorker = CType(sender, BackgroundWorker)
-    e.Result = AzureConnectionTester.TestConnection(uxSchoolName.Text, uxLocalAuthority.Text)
+    ' The names are read on the UI thread in BeginTest and handed in, as controls may not be read
+    ' from this worker thread.
+    Dim names As String() = DirectCast(e.Argument, String())
+    e.Result = AzureConnectionTester.TestConnection(names(0), names(1))
     ' Jumps the bar to full once the test returns. This call needs WorkerReportsProgress to be set
     ' in Load, or it throws.
     bgWorker.ReportProgress(100)
@@ -158,7 +161,7 @@ Public Class Main
     ' At one step per 205 ms, the bar reaches 99 of 100 after about 20 seconds (99 × 205 ms).
     _progressTimer.Interval = 205
     _progressTimer.Start()
-    _testingBackgroundWorker.RunWorkerAsync()
+    _testingBackgroundWorker.RunWorkerAsync(New String() {uxSchoolName.Text, uxLocalAuthority.Text})
   End Sub
 
   ''' <summary>
@@ -215,7 +218,7 @@ Public Class Main
     ' checked.
     If String.IsNullOrEmpty(uxSchoolName.Text.Trim) Then
       uxBeginTest.Enabled = False
-      uxSchoolAuthoritiyRequiredText.Visible = False
+      uxSchoolAuthoritiyRequiredText.Visible = True
     Else
       uxSchoolAuthoritiyRequiredText.Visible = False
       uxBeginTest.Enabled = True
