@@ -30,7 +30,7 @@ Partial Class Main
     Me.uxStatus = New System.Windows.Forms.Label
     Me.uxSchoolNameLabel = New System.Windows.Forms.Label
     Me.uxStartPanel = New System.Windows.Forms.Panel
-    Me.uxSchoolAuthoritiyRequiredText = New System.Windows.Forms.Label
+    Me.uxSchoolAuthorityRequiredText = New System.Windows.Forms.Label
     Me.uxLocalAuthorityLabel = New System.Windows.Forms.Label
     Me.uxLocalAuthority = New System.Windows.Forms.TextBox
     Me.uxTitleControls = New System.Windows.Forms.Panel
@@ -126,7 +126,7 @@ Partial Class Main
     'uxStartPanel
     '
     Me.uxStartPanel.Controls.Add(Me.uxBeginTest)
-    Me.uxStartPanel.Controls.Add(Me.uxSchoolAuthoritiyRequiredText)
+    Me.uxStartPanel.Controls.Add(Me.uxSchoolAuthorityRequiredText)
     Me.uxStartPanel.Controls.Add(Me.uxDescription)
     Me.uxStartPanel.Controls.Add(Me.uxLocalAuthorityLabel)
     Me.uxStartPanel.Controls.Add(Me.uxSchoolNameLabel)
@@ -138,16 +138,16 @@ Partial Class Main
     Me.uxStartPanel.Size = New System.Drawing.Size(568, 408)
     Me.uxStartPanel.TabIndex = 6
     '
-    'uxSchoolAuthoritiyRequiredText
+    'uxSchoolAuthorityRequiredText
     '
-    Me.uxSchoolAuthoritiyRequiredText.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.uxSchoolAuthoritiyRequiredText.ForeColor = System.Drawing.Color.FromArgb(CType(CType(44, Byte), Integer), CType(CType(61, Byte), Integer), CType(CType(176, Byte), Integer))
-    Me.uxSchoolAuthoritiyRequiredText.Location = New System.Drawing.Point(61, 224)
-    Me.uxSchoolAuthoritiyRequiredText.Name = "uxSchoolAuthoritiyRequiredText"
-    Me.uxSchoolAuthoritiyRequiredText.Size = New System.Drawing.Size(447, 32)
-    Me.uxSchoolAuthoritiyRequiredText.TabIndex = 0
-    Me.uxSchoolAuthoritiyRequiredText.Text = "Please enter your school name and local authority" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
-    Me.uxSchoolAuthoritiyRequiredText.TextAlign = System.Drawing.ContentAlignment.TopCenter
+    Me.uxSchoolAuthorityRequiredText.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.uxSchoolAuthorityRequiredText.ForeColor = System.Drawing.Color.FromArgb(CType(CType(44, Byte), Integer), CType(CType(61, Byte), Integer), CType(CType(176, Byte), Integer))
+    Me.uxSchoolAuthorityRequiredText.Location = New System.Drawing.Point(61, 224)
+    Me.uxSchoolAuthorityRequiredText.Name = "uxSchoolAuthorityRequiredText"
+    Me.uxSchoolAuthorityRequiredText.Size = New System.Drawing.Size(447, 32)
+    Me.uxSchoolAuthorityRequiredText.TabIndex = 0
+    Me.uxSchoolAuthorityRequiredText.Text = "Please enter your school name and local authority" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+    Me.uxSchoolAuthorityRequiredText.TextAlign = System.Drawing.ContentAlignment.TopCenter
     '
     'uxLocalAuthorityLabel
     '
@@ -367,7 +367,7 @@ Partial Class Main
   Friend WithEvents uxLocalAuthority As System.Windows.Forms.TextBox
   Friend WithEvents uxTitleControls As System.Windows.Forms.Panel
   Friend WithEvents uxResultPanel As System.Windows.Forms.Panel
-  Friend WithEvents uxSchoolAuthoritiyRequiredText As System.Windows.Forms.Label
+  Friend WithEvents uxSchoolAuthorityRequiredText As System.Windows.Forms.Label
   Friend WithEvents uxTestResultMoreInfo As System.Windows.Forms.Label
   Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
   Friend WithEvents uxStatusImage As System.Windows.Forms.PictureBox

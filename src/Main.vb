@@ -111,7 +111,7 @@ Public Class Main
   End Sub
 
   ''' <summary>
-  ''' Handles text changes to the local autority field
+  ''' Handles text changes to the local authority field
   ''' </summary>
   Private Sub uxLocalAuthority_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxLocalAuthority.TextChanged
     RefreshBeginTestButton()
@@ -218,9 +218,9 @@ Public Class Main
     ' checked.
     If String.IsNullOrEmpty(uxSchoolName.Text.Trim) Then
       uxBeginTest.Enabled = False
-      uxSchoolAuthoritiyRequiredText.Visible = True
+      uxSchoolAuthorityRequiredText.Visible = True
     Else
-      uxSchoolAuthoritiyRequiredText.Visible = False
+      uxSchoolAuthorityRequiredText.Visible = False
       uxBeginTest.Enabled = True
     End If
   End Sub
