@@ -14,7 +14,7 @@ Public Class Main
   ''' <summary>
   ''' Handles all initialisation requirements
   ''' </summary>
-  Private Sub PortTester_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     uxProgress.Step = 1
     ' Must stay True, or ReportProgress in DoWork throws InvalidOperationException.
     _testingBackgroundWorker.WorkerReportsProgress = True
@@ -32,21 +32,20 @@ Public Class Main
   ''' <summary>
   ''' Handles DoWork event
   ''' </summary>
-  Private Sub _bgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles _testingBackgroundWorker.DoWork
-    Dim bgWorker As BackgroundWorker = CType(sender, BackgroundWorker)
+  Private Sub _testingBackgroundWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles _testingBackgroundWorker.DoWork
     ' The names are read on the UI thread in BeginTest and handed in, as controls may not be read
     ' from this worker thread.
     Dim names As String() = DirectCast(e.Argument, String())
     e.Result = AzureConnectionTester.TestConnection(names(0), names(1))
     ' Jumps the bar to full once the test returns. This call needs WorkerReportsProgress to be set
     ' in Load, or it throws.
-    bgWorker.ReportProgress(100)
+    _testingBackgroundWorker.ReportProgress(100)
   End Sub
 
   ''' <summary>
   ''' Handles ProgressChanged event
   ''' </summary>
-  Private Sub _bgWorker_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles _testingBackgroundWorker.ProgressChanged
+  Private Sub _testingBackgroundWorker_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles _testingBackgroundWorker.ProgressChanged
     ' The reported 100 matches the bar's default maximum, which is not changed here.
     uxProgress.Value = e.ProgressPercentage
   End Sub
@@ -54,7 +53,7 @@ Public Class Main
   ''' <summary>
   ''' Handles RunWorkerCompleted event
   ''' </summary>
-  Private Sub _bgWorker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles _testingBackgroundWorker.RunWorkerCompleted
+  Private Sub _testingBackgroundWorker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles _testingBackgroundWorker.RunWorkerCompleted
     Dim result As ConnectionTestResult = DirectCast(e.Result, ConnectionTestResult)
     ' The result is sent on before it is displayed.
     ResultEmailer.TryEmailResult(result)
@@ -66,7 +65,7 @@ Public Class Main
   ''' You may only perform GUI updates in this function; i.e. no disk access, locks, etc.
   ''' If a major event has occured (test completes, mouse clicked etc.) call a function in the next layer that will do the appropriate thing
   ''' </summary>
-  Private Sub _timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _progressTimer.Tick
+  Private Sub _progressTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _progressTimer.Tick
     ' Stops one step short of the maximum, so the bar never shows full until the worker reports
     ' 100.
     If (uxProgress.Value + 1) >= uxProgress.Maximum Then
