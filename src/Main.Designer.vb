@@ -34,7 +34,7 @@ Partial Class Main
     Me.uxLocalAuthorityLabel = New System.Windows.Forms.Label
     Me.uxLocalAuthority = New System.Windows.Forms.TextBox
     Me.uxTitleControls = New System.Windows.Forms.Panel
-    Me.PictureBox1 = New System.Windows.Forms.PictureBox
+    Me.uxLogo = New System.Windows.Forms.PictureBox
     Me.uxResultPanel = New System.Windows.Forms.Panel
     Me.uxRequirements = New System.Windows.Forms.GroupBox
     Me.uxV12Requirements = New System.Windows.Forms.Label
@@ -44,13 +44,13 @@ Partial Class Main
     Me.uxTestResultMoreInfo = New System.Windows.Forms.Label
     Me.uxTestingPanel = New System.Windows.Forms.Panel
     Me.uxProgress = New System.Windows.Forms.ProgressBar
-    Me.Label4 = New System.Windows.Forms.Label
+    Me.uxTestingTitle = New System.Windows.Forms.Label
     Me.uxExit = New System.Windows.Forms.Button
     Me.uxBottomControls = New System.Windows.Forms.Panel
     Me.uxMoreInfo = New System.Windows.Forms.Button
     Me.uxStartPanel.SuspendLayout()
     Me.uxTitleControls.SuspendLayout()
-    CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+    CType(Me.uxLogo, System.ComponentModel.ISupportInitialize).BeginInit()
     Me.uxResultPanel.SuspendLayout()
     Me.uxRequirements.SuspendLayout()
     CType(Me.uxStatusImage, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -170,7 +170,7 @@ Partial Class Main
     '
     'uxTitleControls
     '
-    Me.uxTitleControls.Controls.Add(Me.PictureBox1)
+    Me.uxTitleControls.Controls.Add(Me.uxLogo)
     Me.uxTitleControls.Controls.Add(Me.uxTitle)
     Me.uxTitleControls.Dock = System.Windows.Forms.DockStyle.Top
     Me.uxTitleControls.Location = New System.Drawing.Point(0, 0)
@@ -178,14 +178,14 @@ Partial Class Main
     Me.uxTitleControls.Size = New System.Drawing.Size(568, 55)
     Me.uxTitleControls.TabIndex = 0
     '
-    'PictureBox1
+    'uxLogo
     '
-    Me.PictureBox1.Image = Global.QuanoRio.Primary.My.Resources.Resources.Application1
-    Me.PictureBox1.Location = New System.Drawing.Point(8, 4)
-    Me.PictureBox1.Name = "PictureBox1"
-    Me.PictureBox1.Size = New System.Drawing.Size(60, 50)
-    Me.PictureBox1.TabIndex = 1
-    Me.PictureBox1.TabStop = False
+    Me.uxLogo.Image = Global.QuanoRio.Primary.My.Resources.Resources.Application1
+    Me.uxLogo.Location = New System.Drawing.Point(8, 4)
+    Me.uxLogo.Name = "uxLogo"
+    Me.uxLogo.Size = New System.Drawing.Size(60, 50)
+    Me.uxLogo.TabIndex = 1
+    Me.uxLogo.TabStop = False
     '
     'uxResultPanel
     '
@@ -270,7 +270,7 @@ Partial Class Main
     'uxTestingPanel
     '
     Me.uxTestingPanel.Controls.Add(Me.uxProgress)
-    Me.uxTestingPanel.Controls.Add(Me.Label4)
+    Me.uxTestingPanel.Controls.Add(Me.uxTestingTitle)
     Me.uxTestingPanel.Dock = System.Windows.Forms.DockStyle.Fill
     Me.uxTestingPanel.Location = New System.Drawing.Point(0, 55)
     Me.uxTestingPanel.Name = "uxTestingPanel"
@@ -284,16 +284,16 @@ Partial Class Main
     Me.uxProgress.Size = New System.Drawing.Size(358, 23)
     Me.uxProgress.TabIndex = 2
     '
-    'Label4
+    'uxTestingTitle
     '
-    Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Label4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(44, Byte), Integer), CType(CType(61, Byte), Integer), CType(CType(176, Byte), Integer))
-    Me.Label4.Location = New System.Drawing.Point(18, 134)
-    Me.Label4.Name = "Label4"
-    Me.Label4.Size = New System.Drawing.Size(520, 37)
-    Me.Label4.TabIndex = 0
-    Me.Label4.Text = "Testing Connection..."
-    Me.Label4.TextAlign = System.Drawing.ContentAlignment.TopCenter
+    Me.uxTestingTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.uxTestingTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(44, Byte), Integer), CType(CType(61, Byte), Integer), CType(CType(176, Byte), Integer))
+    Me.uxTestingTitle.Location = New System.Drawing.Point(18, 134)
+    Me.uxTestingTitle.Name = "uxTestingTitle"
+    Me.uxTestingTitle.Size = New System.Drawing.Size(520, 37)
+    Me.uxTestingTitle.TabIndex = 0
+    Me.uxTestingTitle.Text = "Testing Connection..."
+    Me.uxTestingTitle.TextAlign = System.Drawing.ContentAlignment.TopCenter
     '
     'uxExit
     '
@@ -346,7 +346,7 @@ Partial Class Main
     Me.uxStartPanel.ResumeLayout(False)
     Me.uxStartPanel.PerformLayout()
     Me.uxTitleControls.ResumeLayout(False)
-    CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+    CType(Me.uxLogo, System.ComponentModel.ISupportInitialize).EndInit()
     Me.uxResultPanel.ResumeLayout(False)
     Me.uxRequirements.ResumeLayout(False)
     Me.uxRequirements.PerformLayout()
@@ -369,10 +369,10 @@ Partial Class Main
   Friend WithEvents uxResultPanel As System.Windows.Forms.Panel
   Friend WithEvents uxSchoolAuthorityRequiredText As System.Windows.Forms.Label
   Friend WithEvents uxTestResultMoreInfo As System.Windows.Forms.Label
-  Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+  Friend WithEvents uxLogo As System.Windows.Forms.PictureBox
   Friend WithEvents uxStatusImage As System.Windows.Forms.PictureBox
   Friend WithEvents uxTestingPanel As System.Windows.Forms.Panel
-  Friend WithEvents Label4 As System.Windows.Forms.Label
+  Friend WithEvents uxTestingTitle As System.Windows.Forms.Label
   Friend WithEvents uxExit As System.Windows.Forms.Button
   Friend WithEvents uxBottomControls As System.Windows.Forms.Panel
   Friend WithEvents uxProgress As System.Windows.Forms.ProgressBar

@@ -24,7 +24,7 @@ Partial Class MoreInformationDialog
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MoreInformationDialog))
         Me.uxTitleControls = New System.Windows.Forms.Panel()
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.uxLogo = New System.Windows.Forms.PictureBox()
         Me.uxTitle = New System.Windows.Forms.Label()
         Me.uxBottomControls = New System.Windows.Forms.Panel()
         Me.uxClose = New System.Windows.Forms.Button()
@@ -33,14 +33,14 @@ Partial Class MoreInformationDialog
         Me.uxCopyToClipboard = New System.Windows.Forms.Button()
         Me.uxMoreInfo = New System.Windows.Forms.Label()
         Me.uxTitleControls.SuspendLayout()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.uxLogo, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.uxBottomControls.SuspendLayout()
         Me.uxMoreInfoPanel.SuspendLayout()
         Me.SuspendLayout()
         '
         'uxTitleControls
         '
-        Me.uxTitleControls.Controls.Add(Me.PictureBox1)
+        Me.uxTitleControls.Controls.Add(Me.uxLogo)
         Me.uxTitleControls.Controls.Add(Me.uxTitle)
         Me.uxTitleControls.Dock = System.Windows.Forms.DockStyle.Top
         Me.uxTitleControls.Location = New System.Drawing.Point(0, 0)
@@ -48,14 +48,14 @@ Partial Class MoreInformationDialog
         Me.uxTitleControls.Size = New System.Drawing.Size(488, 55)
         Me.uxTitleControls.TabIndex = 1
         '
-        'PictureBox1
+        'uxLogo
         '
-        Me.PictureBox1.Image = Global.QuanoRio.Primary.My.Resources.Resources.Application1
-        Me.PictureBox1.Location = New System.Drawing.Point(8, 4)
-        Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.Size = New System.Drawing.Size(60, 50)
-        Me.PictureBox1.TabIndex = 1
-        Me.PictureBox1.TabStop = False
+        Me.uxLogo.Image = Global.QuanoRio.Primary.My.Resources.Resources.Application1
+        Me.uxLogo.Location = New System.Drawing.Point(8, 4)
+        Me.uxLogo.Name = "uxLogo"
+        Me.uxLogo.Size = New System.Drawing.Size(60, 50)
+        Me.uxLogo.TabIndex = 1
+        Me.uxLogo.TabStop = False
         '
         'uxTitle
         '
@@ -151,7 +151,7 @@ Partial Class MoreInformationDialog
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "More Information"
         Me.uxTitleControls.ResumeLayout(False)
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.uxLogo, System.ComponentModel.ISupportInitialize).EndInit()
         Me.uxBottomControls.ResumeLayout(False)
         Me.uxMoreInfoPanel.ResumeLayout(False)
         Me.uxMoreInfoPanel.PerformLayout()
@@ -159,7 +159,7 @@ Partial Class MoreInformationDialog
 
     End Sub
     Friend WithEvents uxTitleControls As System.Windows.Forms.Panel
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents uxLogo As System.Windows.Forms.PictureBox
     Friend WithEvents uxTitle As System.Windows.Forms.Label
     Friend WithEvents uxBottomControls As System.Windows.Forms.Panel
     Friend WithEvents uxClose As System.Windows.Forms.Button
