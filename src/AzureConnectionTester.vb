@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Net.Sockets
 
 Public Class AzureConnectionTester
 
@@ -18,14 +19,14 @@ Public Class AzureConnectionTester
             connection.Close()
         Catch ex As SqlException
             If ex.Errors.Count > 0 Then
-                ' Only the first error decides the category. These Winsock codes map to host not
-                ' found, timeout and blocked access.
+                ' Only the first error decides the category. Network errors carry their Winsock
+                ' code as the number.
                 Select Case ex.Errors(0).Number
-                    Case 11001
+                    Case SocketError.HostNotFound
                         Return New ConnectionTestResult(False, school, localAuthority, Enums.ConnectionError.WinSockHostNotFound, ex)
-                    Case 10060
+                    Case SocketError.TimedOut
                         Return New ConnectionTestResult(False, school, localAuthority, Enums.ConnectionError.WinSockConnectionTimedOut, ex)
-                    Case 10013
+                    Case SocketError.AccessDenied
                         Return New ConnectionTestResult(False, school, localAuthority, Enums.ConnectionError.WinSockSocketAccessForbidden, ex)
                     ' Login failed means the server was reached and answered, so a rejected login
                     ' is reported as success.
